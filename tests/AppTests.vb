@@ -1,0 +1,35 @@
+Public Class AppTests
+
+    <Fact>
+    Public Sub SettingsAreSavedOnShutdown()
+        Dim settings = My.MySettings.Default
+        Dim loaded = settings.Day ' Mono's Reset resets only the values already loaded
+        settings.Reset()
+        Assert.Equal("", settings.Day)
+        Assert.Equal("", settings.Month)
+        Assert.Equal("", settings.Year)
+        Assert.False(settings.Checked)
+        settings.Day = "16"
+        settings.Month = "12"
+        settings.Year = "2026"
+        settings.Checked = True
+
+        Dim opened As Form = Nothing
+        Dim timer As New Timer With {.Interval = 500}
+        AddHandler timer.Tick, Sub()
+                                   timer.Stop()
+                                   If Application.OpenForms.Count > 0 Then opened = Application.OpenForms(0)
+                                   If opened IsNot Nothing Then opened.Close() Else Application.Exit()
+                               End Sub
+        timer.Start()
+        My.MyApplication.Main(New String() {})
+
+        Assert.IsType(Of Form1)(opened)
+        settings.Reload()
+        Assert.Equal("16", settings.Day)
+        Assert.Equal("12", settings.Month)
+        Assert.Equal("2026", settings.Year)
+        Assert.True(settings.Checked)
+    End Sub
+
+End Class
