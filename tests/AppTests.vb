@@ -32,4 +32,14 @@ Public Class AppTests
         Assert.True(settings.Checked)
     End Sub
 
+    <Fact>
+    Public Sub EveryImageLoads()
+        Dim images = {My.Resources.activate, My.Resources.anti_virus, My.Resources.clés, My.Resources.HOME,
+                      My.Resources.Misc_Search_Computer_icon, My.Resources.netscape, My.Resources.scan,
+                      My.Resources.settings, My.Resources.Settings_Alt, My.Resources.th_icon_small_home1,
+                      My.Resources.Untitled_2, My.Resources.update}
+        For Each image In images
+            Assert.Equal(New Drawing.Size(16, 16), image.Size)
+        Next
+    End Sub
 End Class
